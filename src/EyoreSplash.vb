@@ -71,7 +71,7 @@ Public NotInheritable Class EyoreSplash
     End Sub
 
     Private Sub lblOrder_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblOrder.LinkClicked
-        System.Diagnostics.Process.Start("http://www.brataro.com/products/eyore/")
+        Call New HyperLink().Visit(sender, "http://www.brataro.com/products/eyore/", True)
     End Sub
 
     Private Sub Version_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Version.Click
