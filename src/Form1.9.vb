@@ -2825,7 +2825,7 @@ Partial Public Class Form1
         Me.CloseStorePctEbayLevel3.Name = "CloseStorePctEbayLevel3"
         Me.CloseStorePctEbayLevel3.Size = New System.Drawing.Size(40, 20)
         Me.CloseStorePctEbayLevel3.TabIndex = 18
-        Me.CloseStorePctEbayLevel3.Text = CType(AppReader.GetValue("CloseStoreStorePctEbayLevel1.Text", GetType(System.String)), String)
+        Me.CloseStorePctEbayLevel3.Text = CType(AppReader.GetValue("CloseStorePctEbayLevel3.Text", GetType(System.String)), String)
         '
         'CloseStorePctEbayLevel2
         '
@@ -2873,7 +2873,7 @@ Partial Public Class Form1
         Me.ClosePctEbayLevel3.Name = "ClosePctEbayLevel3"
         Me.ClosePctEbayLevel3.Size = New System.Drawing.Size(40, 20)
         Me.ClosePctEbayLevel3.TabIndex = 8
-        Me.ClosePctEbayLevel3.Text = CType(AppReader.GetValue("TextBox1.Text", GetType(System.String)), String)
+        Me.ClosePctEbayLevel3.Text = CType(AppReader.GetValue("ClosePctEbayLevel3.Text", GetType(System.String)), String)
         '
         'ClosePctEbayLevel2
         '
