@@ -477,7 +477,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The reset values keep the StartLevel column ascending, as the tier tests require.
     ''' </summary>
-    Private Sub ButtonRateEbayReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonRateEbayReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRateEbayReset.Click
         StartEbayLevel1.Text = "0.99"
         RateEbayLevel1.Text = "0.25"
         StartEbayLevel2.Text = "9.99"
@@ -498,7 +498,7 @@ Partial Public Class Form1
     ''' values are left as they are, so the tier warnings can no longer fire because every rate
     ''' difference is 0.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         RateEbayLevel2.Text = RateEbayLevel1.Text
         RateEbayLevel3.Text = RateEbayLevel1.Text
         RateEbayLevel4.Text = RateEbayLevel1.Text
@@ -506,7 +506,7 @@ Partial Public Class Form1
         RateEbayLevel6.Text = RateEbayLevel1.Text
         RateEbayLevel7.Text = RateEbayLevel1.Text
     End Sub
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         StartOverstockLevel1.Text = "0.99"
         RateOverstockLevel1.Text = "0.17"
         StartOverstockLevel2.Text = "9.99"
@@ -524,7 +524,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This is the flat-rate copy for the Overstock table, as in Button3_Click.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         RateOverstockLevel2.Text = RateOverstockLevel1.Text
         RateOverstockLevel3.Text = RateOverstockLevel1.Text
         RateOverstockLevel4.Text = RateOverstockLevel1.Text
@@ -532,7 +532,7 @@ Partial Public Class Form1
         RateOverstockLevel6.Text = RateOverstockLevel1.Text
         RateOverstockLevel7.Text = RateOverstockLevel1.Text
     End Sub
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         StartYahooLevel1.Text = "9.99"
         RateYahooLevel1.Text = "0.05"
         StartYahooLevel2.Text = "24.99"
@@ -552,7 +552,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This is the flat-rate copy for the Yahoo table, as in Button3_Click.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         RateYahooLevel2.Text = RateYahooLevel1.Text
         RateYahooLevel3.Text = RateYahooLevel1.Text
         RateYahooLevel4.Text = RateYahooLevel1.Text

@@ -104,7 +104,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Store_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Store_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseStore30DM.CheckedChanged
         If InitializeComplete = True Then
             ' sender is late-bound and must expose a Checked property.
             If sender.Checked = True Then
