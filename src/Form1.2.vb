@@ -277,6 +277,7 @@ Partial Public Class Form1
         Dim Bid As Double
         Bid = CDbl(StartPrice.Text.PadLeft(2, "0")) * CDbl(QtyListed.Text.PadLeft(1, "0"))
         Dim Profit As Double = CDbl(Soldfor.Text.PadLeft(2, "0")) * CDbl(QtySold.Text.PadLeft(1, "0"))
+        OverstockListingFeeWarning.Visible = False
         Dim StartLevel1 As Double = CDbl(StartOverstockLevel1.Text.PadLeft(1, "0"))
         Dim StartLevel2 As Double = CDbl(StartOverstockLevel2.Text.PadLeft(1, "0"))
         Dim StartLevel3 As Double = CDbl(StartOverstockLevel3.Text.PadLeft(1, "0"))
@@ -380,6 +381,7 @@ Partial Public Class Form1
         Dim Bid As Double
         Bid = CDbl(StartPrice.Text.PadLeft(2, "0")) * CDbl(QtyListed.Text.PadLeft(1, "0"))
         Dim Profit As Double = CDbl(Soldfor.Text.PadLeft(2, "0")) * CDbl(QtySold.Text.PadLeft(1, "0"))
+        YahooListingFeeWarning.Visible = False
         Dim StartLevel1 As Double = CDbl(StartYahooLevel1.Text.PadLeft(1, "0"))
         Dim StartLevel2 As Double = CDbl(StartYahooLevel2.Text.PadLeft(1, "0"))
         Dim StartLevel3 As Double = CDbl(StartYahooLevel3.Text.PadLeft(1, "0"))
