@@ -207,14 +207,12 @@ Partial Public Class Form1
 #Region "Labels Warning help click"
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
         TabControl1.SelectedTab = Settings_Tab
-        Settings_Tab.BringToFront()
         Settings_Tab.Show()
         PaypalMRate.Select()
     End Sub
 
     Private Sub Reserve_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reserve_Label.Click
         TabControl1.SelectedTab = Settings_Tab
-        Settings_Tab.BringToFront()
         Settings_Tab.Show()
         ZeroWhenReserveMissed.Select()
     End Sub
