@@ -2339,7 +2339,6 @@ Partial Public Class Form1
         'CheckBoxSound
         '
         Me.CheckBoxSound.Checked = CType(AppReader.GetValue("CheckBoxSound.Checked", GetType(System.Boolean)), Boolean)
-        Me.CheckBoxSound.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBoxSound.Location = New System.Drawing.Point(296, 64)
         Me.CheckBoxSound.Name = "CheckBoxSound"
         Me.CheckBoxSound.Size = New System.Drawing.Size(112, 24)
