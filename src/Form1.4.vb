@@ -86,11 +86,11 @@ Partial Public Class Form1
     Private Sub Option_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionPictures.ValueChanged, BINPrice.TextChanged, OptionPicturePack.CheckedChanged, OptionSuperSize.CheckedChanged, OptionSlideShow.CheckedChanged, OptionGiftService.CheckedChanged, OptionFeaturedH.CheckedChanged, OptionFeaturedG.CheckedChanged, OptionFeaturedPlus.CheckedChanged, OptionHighlight.CheckedChanged, OptionBorder.CheckedChanged, OptionTenDay.CheckedChanged, OptionScheduled.CheckedChanged, OptionBuyNow.CheckedChanged, OptionBold.CheckedChanged, OptionSubtitle.CheckedChanged, OptionDesigner.CheckedChanged, OptionGallery.CheckedChanged
 
         If InitializeComplete = True Then
-            ' PadLeft(1, "0") turns an empty box into "0" so Double.Parse does not throw;
-            ' non-empty text is unchanged. Buy Now follows the BIN price. Setting Checked
-            ' re-enters this handler only when the value actually changes, so the second pass
-            ' stops.
-            If Double.Parse(BINPrice.Text.PadLeft(1, "0"c)) > 0 Then
+            ' A box that does not parse, empty or a lone sign, counts as 0. Buy Now follows the
+            ' BIN price. Setting Checked re-enters this handler only when the value actually
+            ' changes, so the second pass stops.
+            Dim BuyNowPrice As Double
+            If Double.TryParse(BINPrice.Text, BuyNowPrice) AndAlso BuyNowPrice > 0 Then
                 OptionBuyNow.Checked = True
             Else
                 OptionBuyNow.Checked = False

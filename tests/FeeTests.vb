@@ -73,6 +73,9 @@ Public Class FeeTests
         Main.BINPrice.Text = ""
         Assert.False(Main.OptionBuyNow.Checked)
         Assert.Equal("26.85", Main.Fee_Ebay_Options.Text)
+        ' A lone sign, as typed before a number, counts as no price.
+        Main.BINPrice.Text = "-"
+        Assert.False(Main.OptionBuyNow.Checked)
     End Sub
 
     <Theory>
