@@ -323,18 +323,17 @@ Partial Public Class Form1
                     SaveFileName.Text = myFolder + "Eyore_calculations.csv"
                 End If
                 Try
-                    ' A failed open is swallowed here. SaveFile is left at -1, so callers must
-                    ' test SaveFile rather than rely on their own Try blocks.
+                    ' A failed open leaves SaveFile at -1 and is passed on to the caller's Try block.
                     FileOpen(SaveFile, SaveFileName.Text, OMode, OpenAccess.Default, OpenShare.Default, -1)
                 Catch exp As System.Exception
                     SaveFile = -1
-                    Exit Sub
+                    Throw
                 End Try
                 Dim fi As System.IO.FileInfo
                     fi = New System.IO.FileInfo(SaveFileName.Text)
-                ' The header row is written only to an empty file. Its column order must match the
-                ' order of values in WriteToSaveFile.
-                If fi.Length < 1 Then
+                ' The header row is written only to an empty file opened for writing. Its column order
+                ' must match the order of values in WriteToSaveFile.
+                If fi.Length < 1 And OMode <> OpenMode.Input Then
                     WriteLine(SaveFile, "DateListed", "ItemNo", "Title", "Income", "Expense", "eGross", "eFees", "eNet", "oGross", "oFees", "oNet", "StartPrice", "Reserve", "SoldFor", "inShipping", "inInsurance", "CostUnit", "CostShipping", "CostPacking", "OptionPictures", "OptionBuyNow", "OptionSubtitle", "OptionGallery", "OptionBold", "OptionTenDay", "OptionSlideShow", "OptionHighlight", "OptionSuperSize", "OptionBorder", "OptionPicturePack", "OptionDesigner", "OptionScheduled", "OptionGiftService", "OptionFeaturedPlus", "OptionFeaturedG", "OptionFeaturedH", "yGross", "yFees", "yNet")
                 End If
             End If
@@ -469,7 +468,7 @@ Partial Public Class Form1
             ' closes it.
             OpenSaveFile(OpenMode.Append)
         Catch exp As System.Exception
-            MsgBox("Could not open save file " + myFolder + SaveFileName.Text, MsgBoxStyle.Exclamation)
+            MsgBox("Could not open save file " + SaveFileName.Text, MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
 

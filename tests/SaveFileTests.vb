@@ -54,6 +54,10 @@ Public Class SaveFileTests
     Public Sub ListingEndsOnAHeaderAloneAndSkipsUntitledSales()
         Dim Main As Form1 = NewForm()
         Dim FileName As String = SaveFileIn(Main)
+        ' An empty file lists nothing and is not left open.
+        IO.File.WriteAllText(FileName, "")
+        Main.AddSavesToComboTitle()
+        Assert.Equal(-1, Main.SaveFile)
         Main.OpenSaveFile(OpenMode.Append)
         Click(Main.ButtonCloseSaveFile)
         Main.AddSavesToComboTitle()
@@ -74,6 +78,14 @@ Public Class SaveFileTests
         Later.SaveFileName.Text = FileName
         Later.AddSavesToComboTitle()
         Assert.Equal({"Tin toy"}, Later.ComboTitle.Items.Cast(Of String)().ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub SaveFileThatCannotBeOpenedFailsToItsCaller()
+        Dim Main As Form1 = NewForm()
+        Main.SaveFileName.Text = IO.Path.Combine(NewFolder(), "missing", "sales.csv")
+        Assert.ThrowsAny(Of Exception)(Sub() Main.OpenSaveFile(OpenMode.Append))
+        Assert.Equal(-1, Main.SaveFile)
     End Sub
 
     <Fact>
