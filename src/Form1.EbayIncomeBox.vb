@@ -10,6 +10,11 @@ Partial Public Class Form1
 
 #Region " Windows Form Designer generated code "
 
+    ''' <summary>
+    ''' Declared Public, unlike the Friend fields around it, so code outside this assembly can read
+    ''' or set this box. Narrowing it to Friend would break any such reference.
+    ''' </summary>
+    Public WithEvents Fee_Ebay_Income As System.Windows.Forms.TextBox
 #End Region
 
 End Class
