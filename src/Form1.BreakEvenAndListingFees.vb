@@ -189,35 +189,31 @@ Partial Public Class Form1
                 ' 0.06 to save 0.10.
                 If Bid < StartLevel1 + RateLevel2 - RateLevel1 Then
                     EbayListingFeeWarning.Visible = True
-                    Dim temp As Double = Bid - StartLevel1
                     ToolTip1.SetToolTip(EbayListingFeeWarning, _
-                        "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                        "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel1).ToString, 2))
 
                 End If
             ElseIf Bid <= StartLevel3 Then
                 SellingFee = RateLevel3
                 If Bid < StartLevel2 + RateLevel3 - RateLevel2 Then
                     EbayListingFeeWarning.Visible = True
-                    Dim temp As Double = Bid - StartLevel2
                     ToolTip1.SetToolTip(EbayListingFeeWarning, _
-                            "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                            "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel2).ToString, 2))
                 End If
             ElseIf Bid <= StartLevel4 Then
                 SellingFee = RateLevel4
                 If Bid < StartLevel3 + RateLevel4 - RateLevel3 Then
                     EbayListingFeeWarning.Visible = True
-                    Dim temp As Double = Bid - StartLevel3
                     ToolTip1.SetToolTip(EbayListingFeeWarning, _
-                             "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                             "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel3).ToString, 2))
                 End If
 
             ElseIf Bid <= StartLevel5 Then
                 SellingFee = RateLevel5
                 If Bid < StartLevel4 + RateLevel5 - RateLevel4 Then
                     EbayListingFeeWarning.Visible = True
-                    Dim temp As Double = Bid - StartLevel4
                     ToolTip1.SetToolTip(EbayListingFeeWarning, _
-                            "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                            "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel4).ToString, 2))
 
                 End If
 
@@ -225,9 +221,8 @@ Partial Public Class Form1
                 SellingFee = RateLevel6
                 If Bid < StartLevel5 + RateLevel6 - RateLevel5 Then
                     EbayListingFeeWarning.Visible = True
-                    Dim temp As Double = Bid - StartLevel5
                     ToolTip1.SetToolTip(EbayListingFeeWarning, _
-                            "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                            "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel5).ToString, 2))
 
                 End If
 
@@ -235,9 +230,8 @@ Partial Public Class Form1
                 SellingFee = RateLevel7
                 If Bid < StartLevel6 + RateLevel7 - RateLevel6 Then
                     EbayListingFeeWarning.Visible = True
-                    Dim temp As Double = Bid - StartLevel6
                     ToolTip1.SetToolTip(EbayListingFeeWarning, _
-                            "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                            "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel6).ToString, 2))
 
 
                 End If
@@ -253,7 +247,6 @@ Partial Public Class Form1
         ' A reserve fee is added only when the reserve exceeds sold-for times quantity sold. With
         ' nothing sold, any reserve above 0 adds it.
         If ReserveAmount > Profit Then
-            ReserveAmount = CDbl(Me.Reserve.Text.PadLeft(2, "0"))
             If ReserveAmount <= 49.99 Then
                 SellingFee += 1
             ElseIf ReserveAmount <= 199.99 Then
@@ -261,7 +254,7 @@ Partial Public Class Form1
             Else
                 ' This adds the larger of 1% of the reserve and 100. A 500.00 reserve adds 100,
                 ' and a 20000.00 reserve adds 200.
-                SellingFee = CDbl(SellingFee) + Max(ReserveAmount * 0.01, 100)
+                SellingFee = SellingFee + Max(ReserveAmount * 0.01, 100)
             End If
         End If
 
@@ -299,27 +292,24 @@ Partial Public Class Form1
             SellingFee = RateLevel2
             If Bid < StartLevel1 + RateLevel2 - RateLevel1 Then
                 OverstockListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel1
                 ToolTip1.SetToolTip(OverstockListingFeeWarning, _
-                    "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                    "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel1).ToString, 2))
 
             End If
         ElseIf Bid <= StartLevel3 Then
             SellingFee = RateLevel3
             If Bid < StartLevel2 + RateLevel3 - RateLevel2 Then
                 OverstockListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel2
                 ToolTip1.SetToolTip(OverstockListingFeeWarning, _
-                        "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                        "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel2).ToString, 2))
 
             End If
         ElseIf Bid <= StartLevel4 Then
             SellingFee = RateLevel4
             If Bid < StartLevel3 + RateLevel4 - RateLevel3 Then
                 OverstockListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel3
                 ToolTip1.SetToolTip(OverstockListingFeeWarning, _
-                         "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                         "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel3).ToString, 2))
 
             End If
 
@@ -327,9 +317,8 @@ Partial Public Class Form1
             SellingFee = RateLevel5
             If Bid < StartLevel4 + RateLevel5 - RateLevel4 Then
                 OverstockListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel4
                 ToolTip1.SetToolTip(OverstockListingFeeWarning, _
-                        "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                        "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel4).ToString, 2))
 
             End If
 
@@ -337,32 +326,29 @@ Partial Public Class Form1
             SellingFee = RateLevel6
             If Bid < StartLevel5 + RateLevel6 - RateLevel5 Then
                 OverstockListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel5
                 ToolTip1.SetToolTip(OverstockListingFeeWarning, _
-                        "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                        "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel5).ToString, 2))
 
             End If
         Else
             SellingFee = RateLevel7
             If Bid < StartLevel6 + RateLevel7 - RateLevel6 Then
                 OverstockListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel6
                 ToolTip1.SetToolTip(OverstockListingFeeWarning, _
-                        "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                        "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel6).ToString, 2))
 
             End If
         End If
 
         ReserveAmount = CDbl(Reserve.Text.PadLeft(2, "0"))
         If ReserveAmount > Profit Then
-            ReserveAmount = CDbl(Reserve.Text.PadLeft(2, "0"))
             If ReserveAmount <= 49.99 Then
                 SellingFee += 0.66
             ElseIf ReserveAmount <= 199.99 Then
                 SellingFee += 1.4
             Else
                 ' This adds the larger of 1% of the reserve and 70. A 500.00 reserve adds 70.
-                SellingFee = CDbl(SellingFee) + Max(ReserveAmount * 0.01, 70)
+                SellingFee = SellingFee + Max(ReserveAmount * 0.01, 70)
             End If
         End If
 
@@ -406,58 +392,51 @@ Partial Public Class Form1
             SellingFee = RateLevel2
             If Bid < StartLevel1 + RateLevel2 - RateLevel1 Then
                 YahooListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel1
                 ToolTip1.SetToolTip(YahooListingFeeWarning, _
-                   "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                   "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel1).ToString, 2))
             End If
         ElseIf Bid <= StartLevel3 Then
             SellingFee = RateLevel3
             If Bid < StartLevel2 + RateLevel3 - RateLevel2 Then
                 YahooListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel2
                 ToolTip1.SetToolTip(YahooListingFeeWarning, _
-                       "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                       "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel2).ToString, 2))
             End If
         ElseIf Bid <= StartLevel4 Then
             SellingFee = RateLevel4
             If Bid < StartLevel3 + RateLevel4 - RateLevel3 Then
                 YahooListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel3
                 ToolTip1.SetToolTip(YahooListingFeeWarning, _
-                          "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                          "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel3).ToString, 2))
 
             End If
         ElseIf Bid <= StartLevel5 Then
             SellingFee = RateLevel5
             If Bid < StartLevel4 + RateLevel5 - RateLevel4 Then
                 YahooListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel4
                 ToolTip1.SetToolTip(YahooListingFeeWarning, _
-                          "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                          "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel4).ToString, 2))
 
             End If
         ElseIf Bid <= StartLevel6 Then
             SellingFee = RateLevel6
             If Bid < StartLevel5 + RateLevel6 - RateLevel5 Then
                 YahooListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel5
                 ToolTip1.SetToolTip(YahooListingFeeWarning, _
-                          "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                          "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel5).ToString, 2))
 
             End If
         Else
             SellingFee = RateLevel7
             If Bid < StartLevel6 + RateLevel7 - RateLevel6 Then
                 YahooListingFeeWarning.Visible = True
-                Dim temp As Double = Bid - StartLevel6
                 ToolTip1.SetToolTip(YahooListingFeeWarning, _
-                          "Try lowering the starting price by $" & FormatNumber(temp.ToString, 2))
+                          "Try lowering the starting price by $" & FormatNumber((Bid - StartLevel6).ToString, 2))
             End If
         End If
 
         ReserveAmount = CDbl(Reserve.Text.PadLeft(2, "0"))
         If ReserveAmount > Profit Then
-            ReserveAmount = CDbl(Reserve.Text.PadLeft(2, "0"))
             ' Yahoo uses two flat reserve bands: 0.40 up to 24.99 and 0.75 above.
             If ReserveAmount <= 24.99 Then
                 SellingFee += 0.4

@@ -313,7 +313,6 @@ Partial Public Class Form1
     ''' <param name="OMode"></param>
     ''' <remarks></remarks>
     Public Sub OpenSaveFile(ByVal OMode As Integer)
-        Dim SaveRecord As Eyore_SaveRecord
 
         ' If a file is already open, OMode is ignored and the open handle is reused.
         If SaveFile <= 0 Then

@@ -18,8 +18,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnGhost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGhost.Click
-        Dim x As Double = Me.Opacity
-
         If btnGhost.Text = "ghost" Then
             tbarOpacity_Scroll(sender, e)
             btnGhost.Text = "normal"

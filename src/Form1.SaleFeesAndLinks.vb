@@ -3,7 +3,6 @@ Partial Public Class Form1
 
 #Region " Ebay Option Fee Calculation "
     Function eBayOptionFees() As Double
-        Dim mylistingtype As Boolean
         Dim daysOfAuction As Integer = 0
 
         ' Only the first checked box in myCollection counts. Its text "30d" to "120d" sets 1 to 4
@@ -11,7 +10,6 @@ Partial Public Class Form1
         ' element is cast to CheckBox, so the collection must hold only CheckBoxes.
         For Each control As CheckBox In myCollection
             If control.Checked = True Then
-                mylistingtype = True
                 Select Case control.Text
                     Case "30d"
                         daysOfAuction = 1
