@@ -2,7 +2,7 @@ Imports System.Diagnostics.FileVersionInfo
 
 Public NotInheritable Class EyoreSplash
 
-    Dim timer As Integer
+    Dim secondsLeft As Integer
     Dim MyLicense As License
     Dim configurationAppSettings As System.Configuration.AppSettingsReader = New System.Configuration.AppSettingsReader()
     Private LicenseEmail As String = CType(configurationAppSettings.GetValue("LicenseEmail.Text", GetType(System.String)), String)
@@ -23,13 +23,13 @@ Public NotInheritable Class EyoreSplash
             lblOrder.Visible = False
             lblCounter.Visible = False
             lblRegistered.Visible = True
-            timer = 1
+            secondsLeft = 1
             tmrSplash.Enabled = True
         Else
             ' Rnd() is in [0, 1) and assigning to an Integer rounds, so the wait is 0 to 30
             ' seconds; e.g. 0.52 * 30 = 15.6 gives 16.
-            timer = Rnd() * 30
-            lblCounter.Text = "(" & timer & ")"
+            secondsLeft = Rnd() * 30
+            lblCounter.Text = "(" & secondsLeft & ")"
             tmrSplash.Enabled = True
         End If
 
@@ -39,34 +39,34 @@ Public NotInheritable Class EyoreSplash
     Private Sub tmrSplash_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSplash.Tick
         ' Checked before decrementing, so a start value of n reveals Form1 on tick n + 1; the
         ' registered path (1) waits about two seconds.
-        If timer = 0 Then
+        If secondsLeft = 0 Then
             Form1.Visible = True
             Me.Visible = False
         Else
-            timer -= 1
-            lblCounter.Text = "(" & timer & ")"
+            secondsLeft -= 1
+            lblCounter.Text = "(" & secondsLeft & ")"
         End If
     End Sub
 
     ''' <summary>
-    ''' Stops tmrSplash first because both timers share the timer field; otherwise its tick could
-    ''' show Form1 again mid-countdown.
+    ''' Stops tmrSplash first because both timers share the secondsLeft field; otherwise its tick
+    ''' could show Form1 again mid-countdown.
     ''' </summary>
     Public Sub closingTimer()
         tmrSplash.Enabled = False
         Form1.Visible = False
         Me.Visible = True
-        timer = Rnd() * 30
-        lblCounter.Text = "(" & timer & ")"
+        secondsLeft = Rnd() * 30
+        lblCounter.Text = "(" & secondsLeft & ")"
         tmrStop.Enabled = True
     End Sub
 
     Private Sub tmrStop_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrStop.Tick
-        If timer = 0 Then
+        If secondsLeft = 0 Then
             Me.Close()
         Else
-            timer -= 1
-            lblCounter.Text = "(" & timer & ")"
+            secondsLeft -= 1
+            lblCounter.Text = "(" & secondsLeft & ")"
         End If
     End Sub
 

@@ -44,7 +44,7 @@ Partial Public Class Form1
         StartPrice.Text = "0.00"
         Soldfor.Text = "0.00"
         Income_Shipping.Text = "0.00"
-        Dim flag As Boolean = False
+        Dim Repriced As Boolean = False
 
         ' Nothing inside this loop writes Fee_Overstock_Net. Each pass depends on the net being
         ' refreshed as StartPrice, Soldfor and Income_Shipping are set below. The loop ends when
@@ -57,13 +57,13 @@ Partial Public Class Form1
             ' payment fees themselves depend on the starting price.
             StartPrice.Text = FormatNumber(CalcOverstockBE.ToString, 2)
             Soldfor.Text = StartPrice.Text
-            ' The flag makes the first pass continue even when the net is already positive. A
+            ' Repriced makes the first pass continue even when the net is already positive. A
             ' positive net only ends the search from the second pass on, after at least one
             ' repricing.
-            If CDbl(Fee_Overstock_Net.Text.PadLeft(2, "0")) > 0 And flag Then
+            If CDbl(Fee_Overstock_Net.Text.PadLeft(2, "0")) > 0 And Repriced Then
                 Exit Do
             Else
-                flag = True
+                Repriced = True
             End If
         Loop
         ' Runs after the search, whichever way the loop ended.
@@ -79,16 +79,16 @@ Partial Public Class Form1
         StartPrice.Text = "0.00"
         Soldfor.Text = "0.00"
         Income_Shipping.Text = "0.00"
-        Dim flag As Boolean = False
+        Dim Repriced As Boolean = False
 
         Do While CDbl(Fee_Ebay_Net.Text.PadLeft(2, "0")) <> 0
             Income_Shipping.Text = CostShipping.Text
             StartPrice.Text = FormatNumber(CalcEbayBE.ToString, 2)
             Soldfor.Text = StartPrice.Text
-            If CDbl(Fee_Ebay_Net.Text.PadLeft(2, "0")) > 0 And flag Then
+            If CDbl(Fee_Ebay_Net.Text.PadLeft(2, "0")) > 0 And Repriced Then
                 Exit Do
             Else
-                flag = True
+                Repriced = True
             End If
         Loop
         btnBreakEven.BackColor = StartPrice.BackColor
@@ -103,16 +103,16 @@ Partial Public Class Form1
         StartPrice.Text = "0.00"
         Soldfor.Text = "0.00"
         Income_Shipping.Text = "0.00"
-        Dim flag As Boolean = False
+        Dim Repriced As Boolean = False
 
         Do While CDbl(Fee_Yahoo_Net.Text.PadLeft(2, "0")) <> 0
             Income_Shipping.Text = CostShipping.Text
             StartPrice.Text = FormatNumber(CalcYahooBE.ToString, 2)
             Soldfor.Text = StartPrice.Text
-            If CDbl(Fee_Yahoo_Net.Text.PadLeft(2, "0")) > 0 And flag Then
+            If CDbl(Fee_Yahoo_Net.Text.PadLeft(2, "0")) > 0 And Repriced Then
                 Exit Do
             Else
-                flag = True
+                Repriced = True
             End If
         Loop
         btnBreakEvenYA.BackColor = StartPrice.BackColor
@@ -136,12 +136,12 @@ Partial Public Class Form1
         ' Tiers are compared against the start price times the quantity listed, not the unit
         ' price. For example, 5 units at 2.00 are priced as a 10.00 bid.
         Bid = CDbl(StartPrice.Text.PadLeft(1, "0")) * CDbl(QtyListed.Text.PadLeft(1, "0"))
-        Dim Profit As Double = CDbl(Soldfor.Text.PadLeft(1, "0")) * CDbl(QtySold.Text.PadLeft(1, "0"))
+        Dim SoldTotal As Double = CDbl(Soldfor.Text.PadLeft(1, "0")) * CDbl(QtySold.Text.PadLeft(1, "0"))
         EbayListingFeeWarning.Visible = False
 
-        ' Only the first checked box in myCollection counts, since every case leaves the loop. A
+        ' Only the first checked box in StoreCheckBoxes counts, since every case leaves the loop. A
         ' checked box with any other text still skips the tier table and gives a fee of 0.
-        For Each item As CheckBox In myCollection
+        For Each item As CheckBox In StoreCheckBoxes
             If item.Checked Then
                 hasCategory = True
                 Select Case item.Text
@@ -246,7 +246,7 @@ Partial Public Class Form1
         Dim ReserveAmount As Double = CDbl(Reserve.Text.PadLeft(2, "0"))
         ' A reserve fee is added only when the reserve exceeds sold-for times quantity sold. With
         ' nothing sold, any reserve above 0 adds it.
-        If ReserveAmount > Profit Then
+        If ReserveAmount > SoldTotal Then
             If ReserveAmount <= 49.99 Then
                 SellingFee += 1
             ElseIf ReserveAmount <= 199.99 Then
@@ -269,7 +269,7 @@ Partial Public Class Form1
         Dim ReserveAmount As Double
         Dim Bid As Double
         Bid = CDbl(StartPrice.Text.PadLeft(2, "0")) * CDbl(QtyListed.Text.PadLeft(1, "0"))
-        Dim Profit As Double = CDbl(Soldfor.Text.PadLeft(2, "0")) * CDbl(QtySold.Text.PadLeft(1, "0"))
+        Dim SoldTotal As Double = CDbl(Soldfor.Text.PadLeft(2, "0")) * CDbl(QtySold.Text.PadLeft(1, "0"))
         OverstockListingFeeWarning.Visible = False
         Dim StartLevel1 As Double = CDbl(StartOverstockLevel1.Text.PadLeft(1, "0"))
         Dim StartLevel2 As Double = CDbl(StartOverstockLevel2.Text.PadLeft(1, "0"))
@@ -341,7 +341,7 @@ Partial Public Class Form1
         End If
 
         ReserveAmount = CDbl(Reserve.Text.PadLeft(2, "0"))
-        If ReserveAmount > Profit Then
+        If ReserveAmount > SoldTotal Then
             If ReserveAmount <= 49.99 Then
                 SellingFee += 0.66
             ElseIf ReserveAmount <= 199.99 Then
@@ -366,7 +366,7 @@ Partial Public Class Form1
         Dim ReserveAmount As Double
         Dim Bid As Double
         Bid = CDbl(StartPrice.Text.PadLeft(2, "0")) * CDbl(QtyListed.Text.PadLeft(1, "0"))
-        Dim Profit As Double = CDbl(Soldfor.Text.PadLeft(2, "0")) * CDbl(QtySold.Text.PadLeft(1, "0"))
+        Dim SoldTotal As Double = CDbl(Soldfor.Text.PadLeft(2, "0")) * CDbl(QtySold.Text.PadLeft(1, "0"))
         YahooListingFeeWarning.Visible = False
         Dim StartLevel1 As Double = CDbl(StartYahooLevel1.Text.PadLeft(1, "0"))
         Dim StartLevel2 As Double = CDbl(StartYahooLevel2.Text.PadLeft(1, "0"))
@@ -436,7 +436,7 @@ Partial Public Class Form1
         End If
 
         ReserveAmount = CDbl(Reserve.Text.PadLeft(2, "0"))
-        If ReserveAmount > Profit Then
+        If ReserveAmount > SoldTotal Then
             ' Yahoo uses two flat reserve bands: 0.40 up to 24.99 and 0.75 above.
             If ReserveAmount <= 24.99 Then
                 SellingFee += 0.4

@@ -11,32 +11,32 @@ Partial Public Class Form1
     Public WithEvents Fee_Ebay_Expenses As System.Windows.Forms.TextBox
 
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
-        hl.Visit(sender, "http://www.brataro.com/wiki/index.php/Eyore_Help", True)
+        HL.Visit(sender, "http://www.brataro.com/wiki/index.php/Eyore_Help", True)
     End Sub
 
     ' -------------------------------------------- Link Labels with embeded links -------------------------------------------
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
-        hl.Visit(sender, "http://www.fedex.com/us/", MyLicense.Valid)
+        HL.Visit(sender, "http://www.fedex.com/us/", MyLicense.Valid)
     End Sub
 
     Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
-        hl.Visit(sender, "http://www.usps.com/send/welcome.htm", MyLicense.Valid)
+        HL.Visit(sender, "http://www.usps.com/send/welcome.htm", MyLicense.Valid)
     End Sub
 
     Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
-        hl.Visit(sender, "http://postcalc.usps.gov/", MyLicense.Valid)
+        HL.Visit(sender, "http://postcalc.usps.gov/", MyLicense.Valid)
     End Sub
 
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
-        hl.Visit(sender, "http://www.ups.com/content/us/en/index.jsx", MyLicense.Valid)
+        HL.Visit(sender, "http://www.ups.com/content/us/en/index.jsx", MyLicense.Valid)
     End Sub
 
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
-        hl.Visit(sender, "http://wwwapps.ups.com/calTimeCost?loc=en_US", MyLicense.Valid)
+        HL.Visit(sender, "http://wwwapps.ups.com/calTimeCost?loc=en_US", MyLicense.Valid)
     End Sub
 
     Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
-        hl.Visit(sender, "http://www.fedex.com/ratefinder/home?cc=US&language=en&link=1&lid=//Ship//Pack+Rates+Corp", MyLicense.Valid)
+        HL.Visit(sender, "http://www.fedex.com/ratefinder/home?cc=US&language=en&link=1&lid=//Ship//Pack+Rates+Corp", MyLicense.Valid)
     End Sub
 
     ''' <summary>
@@ -141,17 +141,17 @@ Partial Public Class Form1
     ''' three marketplaces.
     ''' </summary>
     Public Sub SoldNotSold()
-        Dim sngPrice As Double
-        Dim sngReserve As Double
-        Dim sngSoldFor As Double
+        Dim StartPriceF As Double
+        Dim ReserveF As Double
+        Dim SoldForF As Double
         ' Determin if sale completed.  Change closing fee calc from price to sale amount or not charged if not sold.
-        sngPrice = Double.Parse(StartPrice.Text.PadLeft(2, "0"c))
-        sngSoldFor = Double.Parse(Soldfor.Text.PadLeft(2, "0"c))
-        sngReserve = Double.Parse(Reserve.Text.PadLeft(2, "0"c))
+        StartPriceF = Double.Parse(StartPrice.Text.PadLeft(2, "0"c))
+        SoldForF = Double.Parse(Soldfor.Text.PadLeft(2, "0"c))
+        ReserveF = Double.Parse(Reserve.Text.PadLeft(2, "0"c))
         ' Not sold if the sale is below either the start price or the reserve. For example, with a
         ' start of 10, a reserve of 25 and a sale of 20, the item is not sold, and only Reserve is
         ' highlighted below.
-        If sngSoldFor < sngPrice Or sngSoldFor < sngReserve Then
+        If SoldForF < StartPriceF Or SoldForF < ReserveF Then
             eBaySoldLabel.Text = "Not Sold"
             Fee_Ebay_Closing.BackColor = Color.LightSalmon ' Closing Fee - Label
             Fee_Ebay_Payment.BackColor = Color.LightSalmon ' Payment Fee - Label
@@ -175,12 +175,12 @@ Partial Public Class Form1
         OverstockSoldLabel.Text = eBaySoldLabel.Text
         YahooSoldLabel.Text = eBaySoldLabel.Text
         ' Each limit is highlighted on its own, so the user can see which one the sale missed.
-        If sngSoldFor < sngPrice Then
+        If SoldForF < StartPriceF Then
             StartPrice.BackColor = Color.LightSalmon
         Else
             StartPrice.BackColor = Income_Insurance.BackColor
         End If
-        If sngSoldFor < sngReserve Then
+        If SoldForF < ReserveF Then
             Reserve.BackColor = Color.LightSalmon
         Else
             Reserve.BackColor = Income_Insurance.BackColor
@@ -502,13 +502,13 @@ Partial Public Class Form1
 
     Public Sub SaveSettings(Optional ByVal sender As Object = Nothing)
         'Gets rid of any references for example if reinstalled to c:\FileClerk2 instead of c:\VisualStudio
-        Dim MyApplication As Reflection.Assembly
+        Dim thisAssembly As Reflection.Assembly
         Dim fi As System.IO.FileInfo
         Dim xdoc As XmlDocument
 
-        MyApplication = System.Reflection.Assembly.GetExecutingAssembly
+        thisAssembly = System.Reflection.Assembly.GetExecutingAssembly
         ' myFolder is set here with a trailing backslash. The save file paths depend on it.
-        myFolder = System.IO.Path.GetDirectoryName(MyApplication.Location) + "\"
+        myFolder = System.IO.Path.GetDirectoryName(thisAssembly.Location) + "\"
         fi = New System.IO.FileInfo(myFolder + "Eyore.exe.config")
         xdoc = New Xml.XmlDocument
         ' Writes into Eyore.exe.config beside the running assembly. Nothing here catches a load or

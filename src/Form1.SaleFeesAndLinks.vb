@@ -5,10 +5,10 @@ Partial Public Class Form1
     Function eBayOptionFees() As Double
         Dim daysOfAuction As Integer = 0
 
-        ' Only the first checked box in myCollection counts. Its text "30d" to "120d" sets 1 to 4
+        ' Only the first checked box in StoreCheckBoxes counts. Its text "30d" to "120d" sets 1 to 4
         ' periods. Any other text leaves daysOfAuction at 0, which means per-listing rates. Each
         ' element is cast to CheckBox, so the collection must hold only CheckBoxes.
-        For Each control As CheckBox In myCollection
+        For Each control As CheckBox In StoreCheckBoxes
             If control.Checked = True Then
                 Select Case control.Text
                     Case "30d"
@@ -125,7 +125,7 @@ Partial Public Class Form1
         Else
             Dim multiSignon As Boolean
             multiSignon = False
-            For Each control As CheckBox In myCollection
+            For Each control As CheckBox In StoreCheckBoxes
                 If control.Checked = True Then
                     multiSignon = True
                     Exit For
@@ -135,7 +135,7 @@ Partial Public Class Form1
             Dim b1_Threshold As Double = Double.Parse(CloseEbayLevel1.Text.PadLeft(1, "0"))
             Dim b2_Threshold As Double = Double.Parse(CloseEbayLevel2.Text.PadLeft(1, "0"))
 
-            ' Any checked box in myCollection switches all three percentages to the store rates.
+            ' Any checked box in StoreCheckBoxes switches all three percentages to the store rates.
             ' The entries are percents, so 8 becomes 0.08.
             Dim b1_pct As Double = Double.Parse(IIf(multiSignon, CloseStorePctEbayLevel1, ClosePctEbayLevel1).Text.PadLeft(1, "0")) / 100
             Dim b2_pct As Double = Double.Parse(IIf(multiSignon, CloseStorePctEbayLevel2, ClosePctEbayLevel2).Text.PadLeft(1, "0")) / 100

@@ -489,7 +489,7 @@ Partial Public Class Form1
         SoundInst = New SoundClass()
         SaveFile = 0
         SavedRecords = New Collection()
-        myCollection = New Collection()
+        StoreCheckBoxes = New Collection()
         HL = New HyperLink()
 
         'This call is required by the Windows Form Designer.
@@ -512,11 +512,11 @@ Partial Public Class Form1
         ' The store checkboxes are collected and the saved titles loaded only when the license is
         ' already valid at startup.
         If MyLicense.Valid Then
-            myCollection.Add(UseStore30D)
-            myCollection.Add(UseStore30DM)
-            myCollection.Add(UseStore60D)
-            myCollection.Add(UseStore90D)
-            myCollection.Add(UseStore120D)
+            StoreCheckBoxes.Add(UseStore30D)
+            StoreCheckBoxes.Add(UseStore30DM)
+            StoreCheckBoxes.Add(UseStore60D)
+            StoreCheckBoxes.Add(UseStore90D)
+            StoreCheckBoxes.Add(UseStore120D)
             AddSavesToComboTitle()
         End If
         ' Called explicitly because the TextChanged calls during setup were suppressed. This sets

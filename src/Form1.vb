@@ -25,7 +25,7 @@ Partial Public Class Form1
     ''' Add or Count on them earlier throws NullReferenceException.
     ''' </summary>
     Public SavedRecords As Collection
-    Public myCollection As Collection
+    Public StoreCheckBoxes As Collection
 
     Private HL As HyperLink
     ''' <summary>
