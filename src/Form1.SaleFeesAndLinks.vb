@@ -165,7 +165,7 @@ Partial Public Class Form1
             ' For a sale of 100, the fee is 1.31 + 75*0.02 = 2.81.
             FinalValueF = (1.31 + ((SoldForF - 25) * 0.02))
         Else
-            FinalValueF = (28.119999999999997 + ((SoldForF - 1000) * 0.01))
+            FinalValueF = (28.12 + ((SoldForF - 1000) * 0.01))
         End If
 
         ' Overstock.com has discounted rates for OG, and OO members
